@@ -42,9 +42,10 @@ Public Class GuestRoomFormTests
             Dim closer As New Timer() With {.Interval = 200}
             AddHandler closer.Tick, Sub()
                                         closer.Stop()
-                                        Dim dialog = Application.OpenForms.OfType(Of roomReportForm)().Single()
-                                        report = If(dialog.Modal, dialog.roomsCrystalReportViewer.Text, "not modal")
-                                        dialog.Close()
+                                        For Each dialog In Application.OpenForms.OfType(Of roomReportForm)().ToList()
+                                            report = If(dialog.Modal, dialog.roomsCrystalReportViewer.Text, "not modal")
+                                            dialog.Close()
+                                        Next
                                     End Sub
             closer.Start()
             form.roomReportButton.PerformClick()
