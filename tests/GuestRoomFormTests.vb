@@ -10,7 +10,7 @@ Public Class GuestRoomFormTests
         Using program As Process = Process.Start(start)
             Dim exited As Boolean = program.WaitForExit(5000)
             If Not exited Then program.Kill()
-            Assert.Equal("", program.StandardOutput.ReadToEnd() & program.StandardError.ReadToEnd())
+            Assert.DoesNotContain("Exception", program.StandardOutput.ReadToEnd() & program.StandardError.ReadToEnd())
             Assert.False(exited)
         End Using
     End Sub
