@@ -13,6 +13,9 @@ Public Class roomReportForm
         ' report both tables.
         guestAdapter.Fill(dsCottages.Guests)
 
+        'dispose of the report from the last time the form was shown
+        If roomsCrystalReportViewer.ReportSource IsNot Nothing Then roomsCrystalReportViewer.ReportSource.Dispose()
+
         'set the datasource for the report & viewer
         rptRooms.SetDataSource(dsCottages)
         ' This is bound after SetDataSource, so the viewer gets a report that already holds its
