@@ -53,7 +53,6 @@ Public Class CachedRooms
 
     Public Overridable Function GetCustomizedCacheKey(ByVal request As RequestContext) As String Implements ICachedReport.GetCustomizedCacheKey
         ' The key is always Nothing, and the request is not used.
-        Dim key As String = Nothing
-        Return key
+        Return Nothing
     End Function
 End Class
